@@ -91,6 +91,7 @@ Public Class FDJ
             cmd.Parameters.AddWithValue("@ordre", cherOrdre)
             dta = New OleDb.OleDbDataAdapter(cmd)
             cmd.Connection = cnx
+            dts.Clear()
             dta.Fill(dts, "tmpD")
             dtt = dts.Tables("tmpD")
 

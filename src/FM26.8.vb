@@ -15,13 +15,13 @@ Partial Public Class FM26
     ''' FAtt stays visible while the steps below run one after another on the UI thread.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        FAtt.Show()
+        Form1.Show()
         CopierXLSX()
         colonA()
         colonV()
         colonC()
         MsgBox("Mise à jour effectuée!")
-        FAtt.Hide()
+        Form1.Hide()
     End Sub
 
 
@@ -122,7 +122,7 @@ Partial Public Class FM26
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        FCaisse.Show()
+        FDJ.Show()
     End Sub
 
     Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click

@@ -33,39 +33,39 @@ Public Class FMenu
         cmdb = New OleDbCommandBuilder(dta)
         dta.Update(dts, "journal")
         dts.Clear()
-        FAjA.Show()
+        FCA26.Show()
         ' Only one entry screen stays visible at a time.
-        FAjV.Hide()
-        FAjC.Hide()
+        FCV26.Hide()
+        FCC26.Hide()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        FAjA.Hide()
-        FAjC.Hide()
-        FAjV.Show()
+        FCA26.Hide()
+        FCC26.Hide()
+        FCV26.Show()
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        FAjC.Show()
-        FAjA.Hide()
-        FAjV.Hide()
+        FCC26.Show()
+        FCA26.Hide()
+        FCV26.Hide()
     End Sub
 
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        FCA.Show()
+        FCA26.Show()
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        FCV.Show()
+        FCVV.Show()
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        FCC.Show()
+        FCC26.Show()
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        FCaisse.Show()
+        FDJ.Show()
     End Sub
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click

@@ -50,6 +50,7 @@ Public Class Form3
         Dim OB As Microsoft.Office.Interop.Excel.Application
         Dim IR As Integer
         Dim DL As Integer, L As Integer, I As Integer, J As Integer
+        Dim path As String
 
         OB.Visible = False
         path = Application.StartupPath & "\achat26.xlsx"
