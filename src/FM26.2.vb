@@ -89,7 +89,7 @@ Partial Public Class FM26
 
                     End Select
 
-                    If statut = "Enregistrée" And etat = "Billet de banque" Then
+                    If statut = "Enregistrée" And etat = "Billet de banque" And Not Stocke("vente", d1, dev, mont) Then
                         dtr = dts1.Tables("vente").NewRow
                         ' DateO keeps only the date part, while Heure receives the whole cell
                         ' text.
@@ -195,6 +195,7 @@ Partial Public Class FM26
 
                     End Select
 
+                    If Not Stocke("cession", d1, dev, mont) Then
                     dtr = dts1.Tables("cession").NewRow
                     dtr("DateO") = DateValue(d1)
                     dtr("Heure") = d1
@@ -207,6 +208,7 @@ Partial Public Class FM26
                     dts1.Tables("cession").Rows.Add(dtr)
                     cmdb = New OleDbCommandBuilder(dta1)
                     dta1.Update(dts1, "cession")
+                    End If
                 End If
             Next
         End If

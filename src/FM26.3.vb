@@ -309,7 +309,7 @@ Partial Public Class FM26
                         Case "OMR"
                             xordre = 15
                     End Select
-                    If sens = "Enregistrée" Then
+                    If sens = "Enregistrée" And Not Stocke("vente", df, ddo, mttd) Then
                         dtr = dts1.Tables("vente").NewRow
                         dtr.Item("DateO") = DateValue(df)
                         dtr.Item("Heure") = df

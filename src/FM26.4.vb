@@ -118,7 +118,7 @@ Partial Public Class FM26
                     End Select
 
 
-                    If statut = "Finalisée" Then
+                    If statut = "Finalisée" And Not Stocke("cession", heure, devise, montantCDV) Then
                         dtr = dts1.Tables("cession").NewRow
                         ' DateValue keeps only the date part, while Heure stores the full text.
                         dtr("DateO") = DateValue(heure)

@@ -115,7 +115,7 @@ Partial Public Class FM26
                         Case "OMR"
                             xordre = 15
                     End Select
-                    If ncs = "Enregistrée" And vdevise = "Billet de banque" Then
+                    If ncs = "Enregistrée" And vdevise = "Billet de banque" And Not Stocke("achat", xdate, xdevise, xMnt) Then
                         dtr = dts1.Tables("achat").NewRow
                         ' DateO keeps only the date part, while Heure keeps the full text of the
                         ' creation date.
@@ -255,7 +255,7 @@ Partial Public Class FM26
                         Case "OMR"
                             xordre = 15
                     End Select
-                    If ncs = "Enregistrée" And vdevise = "Billet de banque" Then
+                    If ncs = "Enregistrée" And vdevise = "Billet de banque" And Not Stocke("achat", xdate, xdevise, xMnt) Then
                         dtr = dts1.Tables("achat").NewRow
                         dtr.Item("DateO") = DateValue(xdate)
                         dtr.Item("Heure") = xdate
@@ -347,5 +347,14 @@ Partial Public Class FM26
         End If
     End Sub
 #End Region
+
+    ''' <summary>
+    ''' True when the table, as read into dts1, already holds the operation of that date text,
+    ''' currency and amount. Reading resumes after as many sheet rows as the table has rows, and
+    ''' the rows the rules refuse are not stored, so the rows read again are skipped here.
+    ''' </summary>
+    Function Stocke(ByVal table As String, ByVal heure As String, ByVal devise As String, ByVal montant As Double) As Boolean
+        Return dts1.Tables(table).Select("Heure = '" & heure & "' AND Devise = '" & devise & "' AND Montant = " & Str(montant)).Length > 0
+    End Function
 
 End Class

@@ -19,7 +19,7 @@ Module Outils
     End Function
 
     Sub Vider()
-        Requete("delete from achat; delete from vente; delete from cession; update tmpD set Dat1 = null, Achat = 0, CoursA = 0; update tmpAV set MontantA = null, MADA = null, MontantV = null, MADV = null, MontantC = null, MADC = null")
+        Requete("update etablis set nometab = 'Bureau de change'; delete from achat; delete from vente; delete from cession; update tmpD set Dat1 = null, Achat = 0, CoursA = 0; update tmpAV set MontantA = null, MADA = null, MontantV = null, MADV = null, MontantC = null, MADC = null")
         Messages.Clear()
     End Sub
 

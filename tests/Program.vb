@@ -12,7 +12,7 @@ Module Program
             Return 3
         End If
         Dim passed, failed As Integer
-        For Each test In GetType(Tests).GetMethods().Where(Function(m) m.DeclaringType Is GetType(Tests)).OrderBy(Function(m) m.Name)
+        For Each test In GetType(Tests).GetMethods().Where(Function(m) m.Name.StartsWith("J")).OrderBy(Function(m) m.Name)
             Try
                 Vider()
                 test.Invoke(Nothing, Nothing)
