@@ -24,6 +24,7 @@ Public Class FDJ
             cumV = 0
             cumC = 0
             cumCA = 0
+            tot = 0
 
             dts1.Clear()
             sql = "select * from Achat WHERE CDate(DateO)>=? AND CDate(DateO)<=? AND ordre=?"

@@ -9,6 +9,7 @@ Public Class FST
         ' Commits the field still being edited; without these two calls its change would not be
         ' saved.
         Me.Validate()
+        Me.ValidateChildren() ' Mono's Validate does nothing: this commits the field still being edited.
         Me.EtablisBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.BC26DataSet)
 

@@ -1,5 +1,5 @@
 ' Runs every test of the Tests module in name order and ends with the line 'N passed, N failed'.
-' With the argument "quitter", shows FM26 and presses Quitter (the J15 test runs it as a child).
+' With a name's beginning as argument, runs only those tests. With the argument "quitter", shows FM26 and presses Quitter (the J15 test runs it as a child).
 Module Program
     <STAThread()>
     Function Main(ByVal args As String()) As Integer
@@ -12,7 +12,7 @@ Module Program
             Return 3
         End If
         Dim passed, failed As Integer
-        For Each test In GetType(Tests).GetMethods().Where(Function(m) m.Name.StartsWith("J")).OrderBy(Function(m) m.Name)
+        For Each test In GetType(Tests).GetMethods().Where(Function(m) m.Name.StartsWith(If(args.Length > 0, args(0), "J"))).OrderBy(Function(m) m.Name)
             Try
                 Vider()
                 test.Invoke(Nothing, Nothing)

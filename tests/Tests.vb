@@ -84,12 +84,92 @@ Public Module Tests
         Verifier("Référence;Devise;Montant|1;EUR;1000.5|2;USD;20", String.Join("|", File.ReadAllLines(Path.Combine(Dossier(), "achatcsv2.xlsx"))), "lignes")
     End Sub
 
-    Public Sub J07_J08_OuvrirEtLireCsv()
+    Public Sub J07_OuvrirCsv()
         EcrireCsv()
-        Dim f = Menu()
-        Cliquer(f, "Button13")
-        Cliquer(f, "Button14")
+        Cliquer(Menu(), "Button13")
         Verifier(0, Messages.Count, "messages")
+    End Sub
+
+    Public Sub J08_LireCsv()
+        EcrireCsv()
+        Cliquer(Menu(), "Button14")
+        Verifier(0, Messages.Count, "messages")
+    End Sub
+
+    Sub Taper(ByVal g As DataGridView, ByVal ligne As Integer, ByVal colonne As Integer, ByVal texte As String)
+        g.CurrentCell = g.Rows(ligne).Cells(colonne)
+        g.BeginEdit(True)
+        g.EditingControl.Text = texte
+    End Sub
+
+    ' The screen of the menu button lists the table's two rows; the first one's amount is edited,
+    ' the second deleted, a row added, and the save button stores the three changes.
+    Sub Saisie(ByVal bouton As String, ByVal table As String, ByVal prefixe As String, ByVal enregistrer As String)
+        Requete("insert into " & table & " (DateO, Heure, Ordre, Devise, Montant, Cours, MAD) values ('2026-06-15 00:00:00', '15/06/2026 10:30', 0, 'EUR', 1000, 10.8, 10800), ('2026-06-16 00:00:00', '16/06/2026 10:30', 1, 'USD', 200, 9.9, 1980)")
+        Cliquer(Menu(), bouton)
+        Dim ecran = Application.OpenForms.Cast(Of Form).Last()
+        Dim g = CType(ecran.Controls.Find(prefixe & "DataGridView", True)(0), DataGridView)
+        Dim nav = CType(ecran.Controls.Find(prefixe & "BindingNavigator", True)(0), BindingNavigator)
+        Verifier(2, g.Rows.Count, "lignes listées")
+        Taper(g, 0, 6, "1500")
+        g.CurrentCell = g.Rows(1).Cells(2)
+        nav.DeleteItem.PerformClick()
+        nav.AddNewItem.PerformClick()
+        Taper(g, 1, 5, "GBP")
+        Taper(g, 1, 6, "30,5")
+        nav.Items(enregistrer).PerformClick()
+        Verifier("EUR 1500 10,8 10800 15/06/2026 | GBP 30,5   ", Lignes(table), table)
+    End Sub
+
+    Public Sub J09_Achats()
+        Saisie("Button5", "achat", "Achat", "AchatBindingNavigatorSaveItem")
+    End Sub
+
+    Public Sub J10_Ventes()
+        Saisie("Button6", "vente", "Vente", "VenteBindingNavigatorSaveItem1")
+    End Sub
+
+    Public Sub J11_Cessions()
+        Saisie("Button4", "cession", "Cession", "CessionBindingNavigatorSaveItem")
+    End Sub
+
+    Public Sub J12_Societe()
+        Cliquer(Menu(), "Button10")
+        Dim ecran = Ouverte(Of FST)()
+        Verifier("Bureau de change", ecran.Controls.Find("NometabTextBox", True)(0).Text, "nometab")
+        Dim adresse = ecran.Controls.Find("AdresseTextBox", True)(0)
+        adresse.Focus()
+        adresse.Text = "12, avenue Hassan II"
+        CType(ecran.Controls.Find("EtablisBindingNavigator", True)(0), BindingNavigator).Items("EtablisBindingNavigatorSaveItem").PerformClick()
+        Verifier("12, avenue Hassan II", Requete("select Adresse from etablis").Rows(0)(0), "Adresse")
+    End Sub
+
+    ' Purchases, sales and cessions of EUR, USD and CAD, some before 15/06/2026 or after the date.
+    Sub Operations()
+        Requete("insert into achat (DateO, Ordre, Devise, Montant, Cours, MAD) values ('2026-06-10 00:00:00', 0, 'EUR', 777, 10.7, 8314), ('2026-06-15 00:00:00', 0, 'EUR', 1000, 10.8, 10800), ('2026-06-16 00:00:00', 1, 'USD', 200, 9.95, 1990), ('2026-06-17 00:00:00', 0, 'EUR', 400, 10.9, 4360), ('2026-06-18 00:00:00', 0, 'EUR', 999, 11.5, 11488)")
+        Requete("insert into vente (DateO, Ordre, Devise, Montant, Cours, MAD) values ('2026-06-15 00:00:00', 0, 'EUR', 300, 11, 3300), ('2026-06-16 00:00:00', 2, 'CAD', 5, 7, 35), ('2026-06-17 00:00:00', 1, 'USD', 20, 10.1, 202)")
+        Requete("insert into cession (DateO, Ordre, Devise, Montant, Cours, MAD) values ('2026-06-17 00:00:00', 0, 'EUR', 100, 10.85, 1085), ('2026-06-18 00:00:00', 1, 'USD', 50, 9.9, 495)")
+    End Sub
+
+    Public Sub J13_Caisse()
+        Operations()
+        Cliquer(Menu(), "Button7")
+        Dim caisse = Ouverte(Of FDJ)()
+        CType(caisse.Controls.Find("DateTimePicker1", True)(0), DateTimePicker).Value = New Date(2026, 6, 17)
+        Cliquer(caisse, "Caisse")
+        Verifier("EUR 17/06/2026 1000 10,9 | USD 17/06/2026 180 9,95 | CAD 17/06/2026 -5 0 | GBP 17/06/2026 0 0", String.Join(" | ", Requete("select Devise, strftime('%d/%m/%Y', Dat1), Achat, CoursA from tmpD order by Ordre limit 4").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray))), "tmpD")
+        Dim liste = CType(Ouverte(Of FCJ)().Controls.Find("DataGridView1", True)(0), DataGridView)
+        Verifier("USD 180", liste.Rows(1).Cells(0).Value & " " & liste.Rows(1).Cells(2).Value, "FCJ")
+    End Sub
+
+    Public Sub J14_Commission()
+        Operations()
+        Dim f = Menu()
+        CType(f.Controls.Find("DateTimePicker1", True)(0), DateTimePicker).Value = New Date(2026, 6, 15)
+        CType(f.Controls.Find("DateTimePicker2", True)(0), DateTimePicker).Value = New Date(2026, 6, 17)
+        Cliquer(f, "Button8")
+        Verifier("EUR 1400 15160 300 3300 100 1085 | USD 200 1990 20 202 0 0 | CAD 0 0 5 35 0 0", String.Join(" | ", Requete("select Devise, MontantA, MADA, MontantV, MADV, MontantC, MADC from tmpAV order by Ordre limit 3").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray))), "tmpAV")
+        Verifier(16, CType(Ouverte(Of FCommis)().Controls.Find("DataGridView1", True)(0), DataGridView).Rows.Count, "lignes listées")
     End Sub
 
     Public Sub J15_Quitter()
