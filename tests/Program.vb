@@ -23,7 +23,7 @@ Module Program
                 Console.WriteLine("FAIL " & test.Name & ": " & ex.InnerException.ToString())
             End Try
             For Each f In Application.OpenForms.Cast(Of Form).ToList()
-                f.Hide()
+                f.Close()
             Next
         Next
         Console.WriteLine(passed & " passed, " & failed & " failed")
