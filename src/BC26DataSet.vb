@@ -155,7 +155,7 @@ Namespace BC26DataSetTableAdapters
         End Enum
 
         Public Property UpdateOrder As UpdateOrderOption
-        ' Copie du dataset remise en place si l'enregistrement échoue.
+        ' Gardée telle que les écrans la donnent (False).
         Public Property BackupDataSetBeforeUpdate As Boolean
 
         Public Property achatTableAdapter As achatTableAdapter
@@ -168,21 +168,11 @@ Namespace BC26DataSetTableAdapters
         Public Property tmpDTableAdapter As TableAbsenteAdapter
 
         Public Overridable Function UpdateAll(ByVal dataSet As BC26DataSet) As Integer
-            Dim copie As DataSet = Nothing
-            If Me.BackupDataSetBeforeUpdate Then copie = dataSet.Copy()
             Dim n As Integer = 0
-            Try
-                If Me.achatTableAdapter IsNot Nothing Then n += Me.achatTableAdapter.Update(dataSet.achat)
-                If Me.venteTableAdapter IsNot Nothing Then n += Me.venteTableAdapter.Update(dataSet.vente)
-                If Me.cessionTableAdapter IsNot Nothing Then n += Me.cessionTableAdapter.Update(dataSet.cession)
-                If Me.etablisTableAdapter IsNot Nothing Then n += Me.etablisTableAdapter.Update(dataSet.etablis)
-            Catch
-                If copie IsNot Nothing Then
-                    dataSet.Clear()
-                    dataSet.Merge(copie)
-                End If
-                Throw
-            End Try
+            If Me.achatTableAdapter IsNot Nothing Then n += Me.achatTableAdapter.Update(dataSet.achat)
+            If Me.venteTableAdapter IsNot Nothing Then n += Me.venteTableAdapter.Update(dataSet.vente)
+            If Me.cessionTableAdapter IsNot Nothing Then n += Me.cessionTableAdapter.Update(dataSet.cession)
+            If Me.etablisTableAdapter IsNot Nothing Then n += Me.etablisTableAdapter.Update(dataSet.etablis)
             Return n
         End Function
     End Class

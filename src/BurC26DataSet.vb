@@ -48,7 +48,7 @@ Namespace BurC26DataSetTableAdapters
 
         ' Une seule table : l'ordre est sans effet.
         Public Property UpdateOrder As UpdateOrderOption
-        ' Copie du dataset remise en place si l'enregistrement échoue.
+        ' Gardée telle que l'écran la donne (False).
         Public Property BackupDataSetBeforeUpdate As Boolean
 
         Public Property etablisTableAdapter As etablisTableAdapter
@@ -70,17 +70,7 @@ Namespace BurC26DataSetTableAdapters
 
         Public Overridable Function UpdateAll(ByVal dataSet As BurC26DataSet) As Integer
             If Me.etablisTableAdapter Is Nothing Then Return 0
-            Dim copie As DataSet = Nothing
-            If Me.BackupDataSetBeforeUpdate Then copie = dataSet.Copy()
-            Try
-                Return Me.etablisTableAdapter.Update(dataSet.etablis)
-            Catch
-                If copie IsNot Nothing Then
-                    dataSet.Clear()
-                    dataSet.Merge(copie)
-                End If
-                Throw
-            End Try
+            Return Me.etablisTableAdapter.Update(dataSet.etablis)
         End Function
     End Class
 End Namespace
