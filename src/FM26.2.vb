@@ -252,8 +252,7 @@ Partial Public Class FM26
         For i As Integer = 2 To rowc
             Dim dtr As DataRow = Tapp.NewRow
             For j As Integer = 1 To colc
-                ' Empty cells stay DBNull, so a missing amount, rate or MAD value then fails the
-                ' Double conversion below.
+                ' Empty cells stay DBNull, and a missing amount, rate or MAD value reads as 0 below.
                 If Not xp.Cells(i, j).Value Is Nothing Then
                     dtr(j - 1) = xp.Cells(i, j).Value
                 End If
@@ -289,9 +288,9 @@ Partial Public Class FM26
 
             Dim xdate As String = dtrow.Item("Date de création").ToString
             Dim devise1 As String = dtrow.Item("Devise").ToString
-            Dim cour As Double = dtrow.Item("Cours de change accordé")
-            Dim xmont1 As Double = dtrow.Item("Montant en devises")
-            Dim cdmad1 As Double = dtrow.Item("Contrevaleur en MAD")
+            Dim cour As Double = Nombre(dtrow.Item("Cours de change accordé"))
+            Dim xmont1 As Double = Nombre(dtrow.Item("Montant en devises"))
+            Dim cdmad1 As Double = Nombre(dtrow.Item("Contrevaleur en MAD"))
 
             Select Case devise1
                 Case "EUR"

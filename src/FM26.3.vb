@@ -272,9 +272,9 @@ Partial Public Class FM26
                 If sens = "Enregistrée" Then
                     df = drt("Date de création").ToString
                     ddo = drt("Devise").ToString
-                    gtc = drt("Cours de change accordé")
-                    mttd = drt("Montant en devises")
-                    mtd = drt("Contrevaleur en MAD")
+                    gtc = Nombre(drt("Cours de change accordé"))
+                    mttd = Nombre(drt("Montant en devises"))
+                    mtd = Nombre(drt("Contrevaleur en MAD"))
                     Select Case ddo
                         Case "EUR"
                             xordre = 0

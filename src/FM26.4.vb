@@ -74,10 +74,10 @@ Partial Public Class FM26
                     heure = r("Date de la cession").ToString  'l'heure de la cession
 
                     devise = r("Devise").ToString
-                    ' CDbl throws on an empty rate or amount cell, which stops the import.
-                    cours = CDbl(r("Cours appliqué"))
-                    montantCDV = CDbl(r("Montant devises cédées"))
-                    montantMAD = CDbl(r("Contrevaleur en MAD"))
+                    ' An empty rate or amount cell reads as 0.
+                    cours = Nombre(r("Cours appliqué"))
+                    montantCDV = Nombre(r("Montant devises cédées"))
+                    montantMAD = Nombre(r("Contrevaleur en MAD"))
                     If IsDBNull(r(24)) = False Then
 
                     End If

@@ -207,8 +207,7 @@ Partial Public Class FM26
                 dtt.Rows.Add(xdataRow)
             Next
             ' Fields are read here by header text, so the column order of the export does not
-            ' matter, but a renamed header does. An empty rate, amount or MAD cell cannot be
-            ' converted to Double and raises an error.
+            ' matter, but a renamed header does. An empty rate, amount or MAD cell reads as 0.
             For Each drp As Data.DataRow In dtt.Rows()
                 ncs = drp("Statut").ToString()
                 vdevise = drp("Support Devises").ToString()
@@ -218,9 +217,9 @@ Partial Public Class FM26
                     Dim xCours, xMTD, xMnt As Double
                     xdate = drp("Date de création").ToString()
                     xdevise = drp("Devise").ToString()
-                    xCours = drp("Cours de change accordé")
-                    xMnt = drp("Montant en devises")
-                    xMTD = drp("Contrevaleur en MAD")
+                    xCours = Nombre(drp("Cours de change accordé"))
+                    xMnt = Nombre(drp("Montant en devises"))
+                    xMTD = Nombre(drp("Contrevaleur en MAD"))
                     Select Case xdevise
                         Case "EUR"
                             xordre = 0
@@ -355,6 +354,15 @@ Partial Public Class FM26
     ''' </summary>
     Function Stocke(ByVal table As String, ByVal heure As String, ByVal devise As String, ByVal montant As Double) As Boolean
         Return dts1.Tables(table).Select("Heure = '" & heure & "' AND Devise = '" & devise & "' AND Montant = " & Str(montant)).Length > 0
+    End Function
+
+    ''' <summary>
+    ''' The number of a sheet cell copied into a DataTable. An empty cell (DBNull) gives 0, as an
+    ''' empty Range.Value does in the imports that read by column letter.
+    ''' </summary>
+    Function Nombre(ByVal valeur As Object) As Double
+        If IsDBNull(valeur) Then Return 0
+        Return valeur
     End Function
 
 End Class

@@ -1,7 +1,8 @@
 Imports ClosedXML.Excel
 
 ' The office's exports as the tests make them: one header row, then one row a line of values,
-' each value under the column letter given for it.
+' each value under the column letter given for it (Nothing leaves the cell empty: an empty rate
+' reads as 0, and a row not stored may have no rate at all).
 Module Exports
     Public ReadOnly ColonnesAchat As String() = {"A", "D", "AA", "AJ", "AL", "AO", "AN", "AK"}
     Public ReadOnly EntetesAchat As String() = {"Référence", "Date de création", "Statut", "Support Devises", "Devise", "Montant en devises", "Cours de change accordé", "Contrevaleur en MAD"}
@@ -17,9 +18,9 @@ Module Exports
         New Object() {5, "17/06/2026 12:00", "Enregistrée", "Billet de banque", "EUR", 400, 10.9, 4360}}
     Public ReadOnly Ventes As Object()() = {
         New Object() {1, "15/06/2026 15:00", "Enregistrée", "Billet de banque", "EUR", 300, 11, 3300},
-        New Object() {2, "16/06/2026 15:00", "Annulée", "Billet de banque", "EUR", 100, 11, 1100},
+        New Object() {2, "16/06/2026 15:00", "Annulée", "Billet de banque", "EUR", 100, Nothing, Nothing},
         New Object() {3, "16/06/2026 16:00", "Enregistrée", "Carte", "USD", 50, 10.1, 505},
-        New Object() {4, "17/06/2026 16:00", "Enregistrée", "Billet de banque", "USD", 20, 10.1, 202}}
+        New Object() {4, "17/06/2026 16:00", "Enregistrée", "Billet de banque", "USD", 20, Nothing, 202}}
     Public ReadOnly Cessions As Object()() = {
         New Object() {1, "16/06/2026 17:00", "Annulée", "USD", 10, 9.9, 99},
         New Object() {2, "17/06/2026 17:00", "Finalisée", "EUR", 100, 10.85, 1085}}

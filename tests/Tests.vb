@@ -31,7 +31,7 @@ Public Module Tests
         Verifier(0, Directory.GetFiles(telechargements).Length, "Downloads vidé")
         Verifier(True, File.Exists(Path.Combine(Dossier(), "cession.xlsx")), "cession.xlsx")
         Verifier("EUR 1000 10,8 10800 15/06/2026 | USD 200 9,95 1990 16/06/2026 | EUR 400 10,9 4360 17/06/2026", Lignes("achat"), "achat")
-        Verifier("EUR 300 11 3300 15/06/2026 | USD 50 10,1 505 16/06/2026 | USD 20 10,1 202 17/06/2026", Lignes("vente"), "vente")
+        Verifier("EUR 300 11 3300 15/06/2026 | USD 50 10,1 505 16/06/2026 | USD 20 0 202 17/06/2026", Lignes("vente"), "vente")
         Verifier("EUR 100 10,85 1085 17/06/2026", Lignes("cession"), "cession")
         Cliquer(f, "Button1")
         Verifier("3 3 1", Requete("select count(*) from achat").Rows(0)(0) & " " & Requete("select count(*) from vente").Rows(0)(0) & " " & Requete("select count(*) from cession").Rows(0)(0), "rien de plus au second passage")
@@ -43,7 +43,7 @@ Public Module Tests
         Cliquer(f, "Button15")
         Verifier("wah", String.Join(";", Messages), "messages")
         Verifier("EUR 1000 10,8 10800 15/06/2026 | USD 200 9,95 1990 16/06/2026 | EUR 400 10,9 4360 17/06/2026", Lignes("achat"), "achat")
-        Verifier("EUR 300 11 3300 15/06/2026 | USD 20 10,1 202 17/06/2026", Lignes("vente"), "vente")
+        Verifier("EUR 300 11 3300 15/06/2026 | USD 20 0 202 17/06/2026", Lignes("vente"), "vente")
         Verifier("EUR 100 10,85 1085 17/06/2026", Lignes("cession"), "cession")
         Cliquer(f, "Button15")
         Verifier("3 2 1", Requete("select count(*) from achat").Rows(0)(0) & " " & Requete("select count(*) from vente").Rows(0)(0) & " " & Requete("select count(*) from cession").Rows(0)(0), "rien de plus au second passage")
@@ -53,7 +53,7 @@ Public Module Tests
         EcrireTout(Dossier(), "achat.xlsx", "vente.xlsx", "cession.xlsx")
         Requete("insert into vente (DateO, Devise, Montant, Cours, MAD) values ('2026-06-01 00:00:00', 'GBP', 5, 12, 60)")
         Cliquer(Menu(), "Button16")
-        Verifier("EUR 300 11 3300 15/06/2026 | USD 50 10,1 505 16/06/2026 | USD 20 10,1 202 17/06/2026", Lignes("vente"), "vente")
+        Verifier("EUR 300 11 3300 15/06/2026 | USD 50 10,1 505 16/06/2026 | USD 20 0 202 17/06/2026", Lignes("vente"), "vente")
     End Sub
 
     Public Sub J04_Cessions()
