@@ -299,16 +299,16 @@ Partial Public Class FM26
         fichG = fich4
         If fich4 <> "" Then
             ' The export is first renamed inside Downloads to a fixed name, so the copy below
-            ' finds it whatever its suffix.
-            My.Computer.FileSystem.RenameFile(DownloadFolder & "\" & fichG, "achat.xlsx")
+            ' finds it whatever its suffix; it replaces one that an earlier failed copy left there.
+            My.Computer.FileSystem.MoveFile(DownloadFolder & "\" & fichG, DownloadFolder & "\achat.xlsx", True)
         End If
         fichG = fich5
         If fich5 <> "" Then
-            My.Computer.FileSystem.RenameFile(DownloadFolder & "\" & fichG, "vente.xlsx")
+            My.Computer.FileSystem.MoveFile(DownloadFolder & "\" & fichG, DownloadFolder & "\vente.xlsx", True)
         End If
         fichG = fich6
         If fich6 <> "" Then
-            My.Computer.FileSystem.RenameFile(DownloadFolder & "\" & fichG, "cession.xlsx")
+            My.Computer.FileSystem.MoveFile(DownloadFolder & "\" & fichG, DownloadFolder & "\cession.xlsx", True)
         End If
 
         fich4 = DownloadFolder & "\achat.xlsx"
