@@ -12,7 +12,7 @@ Partial Public Class FM26
     Sub ventR()
         Dim xapp As Excel.Application
         Dim Tapp As New DataTable
-        Dim xapp1 As New Excel.Application
+        Dim xapp1 As Excel.Application
         Dim derlig As Integer
         Dim i As Object
 
@@ -124,7 +124,7 @@ Partial Public Class FM26
     Sub cesR()
         Dim xapp As Excel.Application
         Dim Tapp As New DataTable
-        Dim xapp1 As New Excel.Application
+        Dim xapp1 As Excel.Application
         Dim derlig As Integer
         Dim i As Object
 

@@ -27,7 +27,7 @@ Partial Public Class FM26
         Dim dtt As New DataTable
         Dim nrow As Integer
         Dim WorksheetTemp As Microsoft.Office.Interop.Excel.Worksheet
-        Dim xlFichexel As New Microsoft.Office.Interop.Excel.Application
+        Dim xlFichexel As Microsoft.Office.Interop.Excel.Application
         Dim achattemp As New Microsoft.Office.Interop.Excel.Application
         Dim ni As Object
         achattemp.Visible = False
@@ -152,7 +152,7 @@ Partial Public Class FM26
         Dim dtt As New DataTable
         Dim nrow As Integer
         Dim WorksheetTemp As Microsoft.Office.Interop.Excel.Worksheet
-        Dim xlFichexel As New Microsoft.Office.Interop.Excel.Application
+        Dim xlFichexel As Microsoft.Office.Interop.Excel.Application
         Dim achattemp As New Microsoft.Office.Interop.Excel.Application
         achattemp.Visible = False
         'Pour exploiter le contenu du fichier BaseFichier

@@ -46,7 +46,7 @@ Public Class Form3
 
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
         On Error Resume Next
-        Dim Obj As New Microsoft.Office.Interop.Excel.Application
+        Dim Obj As Microsoft.Office.Interop.Excel.Application
         Dim OB As Microsoft.Office.Interop.Excel.Application
         Dim IR As Integer
         Dim DL As Integer, L As Integer, I As Integer, J As Integer
