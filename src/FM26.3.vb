@@ -35,6 +35,7 @@ Partial Public Class FM26
         srow = 0
         ' One is subtracted for the header row, so a used range of 51 rows shows 50.
         MsgBox(nbV - 1)
+        xLapp = New Excel.Application
         xLapp.Visible = False
         fich1 = Application.StartupPath & "\cession.xlsx"
         xLapp.Workbooks.Open(fich1)

@@ -260,15 +260,15 @@ Partial Public Class FM26
     Private Sub FM26_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim Cpt As Integer = 0
         Dim Prs1 As System.Diagnostics.Process
-        ' The returned list includes this process. When two or more are running, the second one in
-        ' the list is killed, and it may be this instance.
+        ' The returned list includes this process. When two or more are running, this instance
+        ' says so and ends, and the one already running keeps its work.
         Dim AllProcess As Process() = Process.GetProcessesByName("Commis26")
 
         For Each Prs1 In AllProcess
             Cpt = Cpt + 1
             If Cpt = 2 Then
-                Prs1.Kill()
                 MsgBox("Application déjà lancée !!")
+                Process.GetCurrentProcess().Kill()
             End If
         Next
         Call Etab()
