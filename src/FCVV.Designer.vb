@@ -84,6 +84,24 @@ Partial Class FCVV
         CodeDLabel.Text = "Code D:"
         CodeDLabel.Visible = False
         '
+        'VenteBindingNavigator
+        '
+        Me.VenteBindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
+        Me.VenteBindingNavigator.BindingSource = Me.VenteBindingSource
+        Me.VenteBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.VenteBindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
+        Me.VenteBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.VenteBindingNavigatorSaveItem})
+        Me.VenteBindingNavigator.Location = New System.Drawing.Point(0, 0)
+        Me.VenteBindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem
+        Me.VenteBindingNavigator.MoveLastItem = Me.BindingNavigatorMoveLastItem
+        Me.VenteBindingNavigator.MoveNextItem = Me.BindingNavigatorMoveNextItem
+        Me.VenteBindingNavigator.MovePreviousItem = Me.BindingNavigatorMovePreviousItem
+        Me.VenteBindingNavigator.Name = "VenteBindingNavigator"
+        Me.VenteBindingNavigator.PositionItem = Me.BindingNavigatorPositionItem
+        Me.VenteBindingNavigator.Size = New System.Drawing.Size(850, 25)
+        Me.VenteBindingNavigator.TabIndex = 0
+        Me.VenteBindingNavigator.Text = "BindingNavigator1"
+        '
         'BindingNavigatorAddNewItem
         '
         Me.BindingNavigatorAddNewItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image

@@ -5,7 +5,7 @@ Public Class FCVV
     Dim da As New OleDbDataAdapter("SELECT * FROM Achat ORDER BY Heure", cnx2)
     Dim dt As New DataTable
 
-    Private Sub VenteBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub VenteBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VenteBindingNavigatorSaveItem.Click
         Me.Validate()
         Me.VenteBindingSource.EndEdit()
     End Sub
@@ -40,6 +40,9 @@ Public Class FCVV
             ' SELECT. Only the first row with this Num is removed.
             cmdb1 = New OleDbCommandBuilder(dta1)
             dta1.Update(dts1, "vente")
+        Else
+            ' No such sale any more (already deleted): the cash is not credited again.
+            Exit Sub
         End If
         sql = "select * from devise where Code=?"
         Cmd2 = New OleDbCommand(sql)
