@@ -11,8 +11,9 @@ Public Class Form3
 
         Try
             ' Téléchargement du fichier
-            Dim webClient As New WebClient()
-            webClient.DownloadFile(address:=fileUrl, fileName:=nomFichier)
+            Using webClient As New WebClient()
+                webClient.DownloadFile(address:=fileUrl, fileName:=nomFichier)
+            End Using
 
             MessageBox.Show("Téléchargement terminé")
         Catch ex As Exception
@@ -126,7 +127,7 @@ Public Class Form3
         ' Turning alerts off lets SaveAs overwrite the existing achat26.xlsx without a prompt.
         OB.DisplayAlerts = False
 
-        OB.SaveAs(Application.StartupPath & "\achat26.xlsx",,,,,,,,, True)
+        OB.ActiveWorkbook.SaveAs(Application.StartupPath & "\achat26.xlsx",,,,,,,,, True)
 
         OB.Workbooks.Application.SaveWorkspace
         OB.Workbooks.Close()

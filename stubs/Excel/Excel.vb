@@ -50,14 +50,6 @@ Namespace Global.Microsoft.Office.Interop.Excel
             ActiveWorkbook.Save()
         End Sub
 
-        Public Sub SaveAs(Filename As Object, Optional FileFormat As Object = Nothing, Optional Password As Object = Nothing,
-                          Optional WriteResPassword As Object = Nothing, Optional ReadOnlyRecommended As Object = Nothing,
-                          Optional CreateBackup As Object = Nothing, Optional AccessMode As Object = Nothing,
-                          Optional ConflictResolution As Object = Nothing, Optional AddToMru As Object = Nothing,
-                          Optional TextCodepage As Object = Nothing)
-            ActiveWorkbook.SaveAs(Filename)
-        End Sub
-
         Public Sub SaveWorkspace(Optional Filename As Object = Nothing)
         End Sub
 
@@ -157,7 +149,11 @@ Namespace Global.Microsoft.Office.Interop.Excel
             xl.SaveAs(path)
         End Sub
 
-        Public Sub SaveAs(Filename As Object, Optional FileFormat As Object = Nothing)
+        Public Sub SaveAs(Filename As Object, Optional FileFormat As Object = Nothing, Optional Password As Object = Nothing,
+                          Optional WriteResPassword As Object = Nothing, Optional ReadOnlyRecommended As Object = Nothing,
+                          Optional CreateBackup As Object = Nothing, Optional AccessMode As Object = Nothing,
+                          Optional ConflictResolution As Object = Nothing, Optional AddToMru As Object = Nothing,
+                          Optional TextCodepage As Object = Nothing)
             path = CStr(Filename)
             xl.SaveAs(path)
         End Sub
