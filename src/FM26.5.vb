@@ -6,8 +6,8 @@ Partial Public Class FM26
         monAPPLI_EXCEL.Visible = False
         fich1 = Application.StartupPath & "\achat.xlsx"
         Dim jour As String
-        ' Takes characters 1-2, 4-5 and 7-8 of the date text, so a dd/MM/yyyy date becomes ddMMyy.
-        jour = Mid(Today(), 1, 2) & Mid(Today(), 4, 2) & Mid(Today(), 7, 2)
+        ' Day, month and two-digit year, whatever the regional date format: 25/03/2024 gives 250324.
+        jour = Format(Today(), "ddMMyy")
         monAPPLI_EXCEL.Workbooks.Open(fich1)
         Dim xls As Microsoft.Office.Interop.Excel.Worksheet
         xls = monAPPLI_EXCEL.ActiveWorkbook.Worksheets("operation_achat_view")
@@ -195,8 +195,8 @@ Partial Public Class FM26
         monAPPLI_EXCEL.Application.Quit()
         MsgBox("Données Importées")
         Dim chem As String = ""
-        ' Uses four year characters from position 7, so dd/MM/yyyy gives dd-MM-yyyy.
-        Dim ext As String = Mid(Today(), 1, 2) & "-" & Mid(Today(), 4, 2) & "-" & Mid(Today(), 7, 4)
+        ' dd-MM-yyyy, whatever the regional date format.
+        Dim ext As String = Format(Today(), "dd-MM-yyyy")
         Dim pointeur As Boolean = False
         chem = Application.StartupPath & "\Sauv"
         Dim vl As String

@@ -13,9 +13,8 @@ Partial Public Class FM26
         fich1 = Application.StartupPath & "\achat.xlsx"
 
 
-        ' Characters 1–2, 4–5 and 7–8 of today's date as text, so the suffix depends on the
-        ' regional date format.
-        dat = Mid(Today, 1, 2) & Mid(Today, 4, 2) & Mid(Today, 7, 2)
+        ' Day, month and two-digit year of today, whatever the regional date format.
+        dat = Format(Today, "ddMMyy")
 
 
         fich1 = Application.StartupPath & "\cession.xlsx"

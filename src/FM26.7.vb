@@ -17,9 +17,9 @@ Partial Public Class FM26
         Dim appExcel As New Excel.Application
         appExcel.Visible = False
         fich1 = Application.StartupPath + "\achat.xlsx"
-        ' Relies on Today's text in the current culture. Under dd/MM/yyyy, 25/03/2024 gives
+        ' Day, month and two-digit year, whatever the regional date format: 25/03/2024 gives
         ' "250324", so the copy is named achat250324.xlsx.
-        Dim xdate As String = Mid(Today, 1, 2) + Mid(Today, 4, 2) + Mid(Today, 7, 2)
+        Dim xdate As String = Format(Today, "ddMMyy")
         appExcel.Workbooks.Open(fich1)
         Dim wk As Excel.Worksheet
         wk = appExcel.ActiveWorkbook.Worksheets.Item("operation_achat_view")
