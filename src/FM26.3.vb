@@ -130,16 +130,16 @@ Partial Public Class FM26
         End If
 
         For Each drt In dtable.Rows
-            ' From here on a failing statement is skipped, so a value that cannot be read keeps
-            ' what the previous row set.
+            ' From here on a failing statement is skipped, and Err is cleared at each row; a row
+            ' with a value that cannot be read is not stored. An empty cell reads as 0.
             On Error Resume Next
             sens = drt("Statut").ToString
             df = drt("Date de la cession").ToString
             ddo = drt("Devise").ToString
             ' The rate is read by position: index 24 is the 25th column of the sheet.
-            gtc = drt(24)
-            mttd = drt("Montant devises à céder")
-            mtd = drt("Contrevaleur en MAD")
+            gtc = Nombre(drt(24))
+            mttd = Nombre(drt("Montant devises à céder"))
+            mtd = Nombre(drt("Contrevaleur en MAD"))
             ' Each currency gets a fixed sort code from 0 to 15; a code not listed leaves xordre
             ' as the previous row set it.
             Select Case ddo
@@ -177,7 +177,7 @@ Partial Public Class FM26
                     xordre = 15
             End Select
             ' Only this exact status text is stored, so accents and case must match the export.
-            If sens = "Finalisée" Then
+            If sens = "Finalisée" And Err.Number = 0 Then
                 dtr = dts1.Tables("cession").NewRow
                 ' DateValue keeps only the date, while Heure gets the full date and time text.
                 dtr.Item("DateO") = DateValue(df)
