@@ -90,7 +90,7 @@ Partial Public Class FM26
         Dim xlObject = CreateObject("Excel.Application")
         ' Ouvrir un classeur Excel
         fich1 = Application.StartupPath & "\" & "achatcsv.csv"
-        Dim xlBook = xlObject.Workbooks.Open(fich1)
+        xlObject.Workbooks.Open(fich1)
 
         ' Rendre l'application Excel visible pour le débogage
         xlObject.Visible = True

@@ -16,23 +16,18 @@ Partial Public Class FM26
     Sub tmp()
         Dim xLapp As Excel.Application
         Dim xLwrite As Excel.Worksheet
-        Dim srow As Integer
         Dim srow1 As Integer
-        Dim ss As Object
-        Dim dtable As New DataTable
         xLapp = New Excel.Application
         xLapp.Visible = False
         fich1 = Application.StartupPath & "\vente.xlsx"
         xLapp.Workbooks.Open(fich1)
         xLwrite = xLapp.ActiveWorkbook.Worksheets("operation_vente_view")
-        srow = 0
         nbV = xLwrite.UsedRange.Rows.Count
         srow1 = xLwrite.Cells(xLwrite.Rows.Count, 1).End(Excel.XlDirection.xlUp).Row
         ' Turning alerts off lets the workbook close without Excel asking whether to save.
         xLapp.DisplayAlerts = False
         xLapp.Workbooks.Close()
         xLapp.Application.Quit()
-        srow = 0
         ' One is subtracted for the header row, so a used range of 51 rows shows 50.
         MsgBox(nbV - 1)
         xLapp = New Excel.Application
@@ -55,7 +50,6 @@ Partial Public Class FM26
         'Sub 2
         Dim app As Excel.Application
         Dim dtable As New DataTable
-        Dim srow2 As Integer
         Dim iColCount As Integer
         Dim rCount As Integer
         Dim GrillRG As Excel.Range
@@ -84,7 +78,6 @@ Partial Public Class FM26
         ' One column beyond the used range is read, so the table gets an extra named column that
         ' the data loop below leaves empty.
         iColCount = GrillRG.Columns.Count + 1
-        srow2 = 0
         For i = 1 To iColCount
             ' returns the value from the cell
             colName = GrillRG.Cells(1, i).Value
@@ -205,7 +198,6 @@ Partial Public Class FM26
     Sub colonV()
         'Sub 2
         Dim app As Excel.Application
-        Dim cellValue As Object
         Dim iColCount As Integer
         Dim rCount As Integer
         Dim GrillRG As Excel.Range

@@ -6,7 +6,6 @@ Partial Public Class FM26
         Dim dtx As New DataTable
 
         Dim appXL As Microsoft.Office.Interop.Excel.Application
-        Dim wbXL As Microsoft.Office.Interop.Excel.Workbook
         Dim shXL As Microsoft.Office.Interop.Excel.Worksheet
         'Start Excel and get Application object.
         appXL = New Microsoft.Office.Interop.Excel.Application
@@ -46,7 +45,7 @@ Partial Public Class FM26
             For col = 1 To maxC
                 ' The header texts become column names, and later lookups use them ("Statut",
                 ' "Devise"…). A repeated header makes Columns.Add throw.
-                cols = CStr(rn.Cells(1, col).Value)
+                cols = rn.Cells(1, col).Value
                 If String.IsNullOrWhiteSpace(cols) Then cols = "Colonne" & col
                 dtx.Columns.Add(cols)
             Next
@@ -63,10 +62,9 @@ Partial Public Class FM26
                 Next
                 dtx.Rows.Add(dr)
             Next
-            Dim devise, marge, statut As String
+            Dim devise, statut As String
             Dim montantCDV, montantMAD, cours As Double
 
-            Dim xdate As Date
             Dim heure As String
             For Each r As DataRow In dtx.Rows
                 statut = r("Statut").ToString

@@ -15,7 +15,6 @@ Partial Public Class FM26
         nlig1 = xls.UsedRange.Rows.Count
         fich2 = Application.StartupPath & "\achat" & jour & ".xlsx"
         FileCopy(fich1, fich2)
-        Dim x(nlig1) As Object
 
         Call connect26()
         sql = "select * from achat"
@@ -84,7 +83,6 @@ Partial Public Class FM26
         nlig1 = xls.UsedRange.Rows.Count
         fich2 = Application.StartupPath & "\vente" & jour & ".xlsx"
         FileCopy(fich1, fich2)
-        Dim y(nlig1) As Object
         sql = "select * from vente"
         cmd1 = New OleDb.OleDbCommand(sql)
         dta1 = New OleDb.OleDbDataAdapter(cmd1)
@@ -197,7 +195,6 @@ Partial Public Class FM26
         Dim chem As String = ""
         ' dd-MM-yyyy, whatever the regional date format.
         Dim ext As String = Format(Today(), "dd-MM-yyyy")
-        Dim pointeur As Boolean = False
         chem = Application.StartupPath & "\Sauv"
         Dim vl As String
         vl = Dir(chem, vbDirectory)

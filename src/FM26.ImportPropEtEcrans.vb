@@ -27,7 +27,6 @@ Partial Public Class FM26
         fich2 = Application.StartupPath + "\achat" + xdate + ".xlsx"
         ' The copy is made before any row is read, so it exists even if the import then fails.
         FileCopy(fich1, fich2)
-        Dim excelTable(xqteligne) As Object
         Call connect26()
         sql = "select * from achat"
         cmd1 = New OleDb.OleDbCommand(sql)
@@ -112,7 +111,6 @@ Partial Public Class FM26
         Dim xqteligne1 As Integer = wk.UsedRange.Rows.Count
         fich2 = Application.StartupPath + "\vente" + xdate + ".xlsx"
         FileCopy(fich1, fich2)
-        Dim excelTable1(xqteligne1) As Object
 
         sql = "select * from vente"
         cmd1 = New OleDb.OleDbCommand(sql)

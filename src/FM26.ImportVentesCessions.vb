@@ -11,8 +11,6 @@ Partial Public Class FM26
     ''' </summary>
     Sub ventR()
         Dim xapp As Excel.Application
-        Dim Tapp As New DataTable
-        Dim xapp1 As Excel.Application
         Dim derlig As Integer
         Dim i As Object
 
@@ -123,8 +121,6 @@ Partial Public Class FM26
     ''' </summary>
     Sub cesR()
         Dim xapp As Excel.Application
-        Dim Tapp As New DataTable
-        Dim xapp1 As Excel.Application
         Dim derlig As Integer
         Dim i As Object
 

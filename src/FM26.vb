@@ -24,10 +24,8 @@ Partial Public Class FM26
 
 #Region "3- Achat-R1"
     Sub achR()
-        Dim dtt As New DataTable
         Dim nrow As Integer
         Dim WorksheetTemp As Microsoft.Office.Interop.Excel.Worksheet
-        Dim xlFichexel As Microsoft.Office.Interop.Excel.Application
         Dim achattemp As New Microsoft.Office.Interop.Excel.Application
         Dim ni As Object
         achattemp.Visible = False
@@ -152,7 +150,6 @@ Partial Public Class FM26
         Dim dtt As New DataTable
         Dim nrow As Integer
         Dim WorksheetTemp As Microsoft.Office.Interop.Excel.Worksheet
-        Dim xlFichexel As Microsoft.Office.Interop.Excel.Application
         Dim achattemp As New Microsoft.Office.Interop.Excel.Application
         achattemp.Visible = False
         'Pour exploiter le contenu du fichier BaseFichier
@@ -170,7 +167,6 @@ Partial Public Class FM26
         dta1.Fill(dts1, "achat")
         dtt1 = dts1.Tables("achat")
         nb = dtt1.Rows.Count
-        Dim Wsheettemp As Microsoft.Office.Interop.Excel.Worksheet
         If nb < (nrow - 1) Then
             Dim max As Integer
             Dim nol As Integer
@@ -182,8 +178,7 @@ Partial Public Class FM26
             nbre = nrow - 1 - nb
             ''''Chargement des enregistrements du fichier valider
 
-            Wsheettemp = WorksheetTemp
-            achatrng = Wsheettemp.UsedRange
+            achatrng = WorksheetTemp.UsedRange
             xcolumncount = achatrng.Columns.Count
             ' Header cells become DataTable column names, and blank ones are named "Colonne" plus
             ' the column number. Two identical headers make Columns.Add throw.

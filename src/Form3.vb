@@ -24,12 +24,9 @@ Public Class Form3
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         Dim Obj As New Microsoft.Office.Interop.Excel.Application
-        Dim Wc As Microsoft.Office.Interop.Excel.WorkbookConnection
         Dim fichier As String = ""
         Dim derL As Integer
         Dim sh As Microsoft.Office.Interop.Excel.Worksheet
-        Dim wb As Microsoft.Office.Interop.Excel.Workbook
-        Dim app As Application
 
         Obj.Visible = False
         fichier = Application.StartupPath & "\achat26.xlsx"
@@ -47,10 +44,9 @@ Public Class Form3
 
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
         On Error Resume Next
-        Dim Obj As Microsoft.Office.Interop.Excel.Application
         Dim OB As Microsoft.Office.Interop.Excel.Application
         Dim IR As Integer
-        Dim DL As Integer, L As Integer, I As Integer, J As Integer
+        Dim DL As Integer, I As Integer
         Dim path As String
 
         OB.Visible = False

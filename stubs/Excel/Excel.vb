@@ -17,9 +17,6 @@ Namespace Global.Microsoft.Office.Interop.Excel
         xlOpenXMLWorkbook = 51
     End Enum
 
-    Public Class WorkbookConnection
-    End Class
-
     <System.Runtime.InteropServices.ProgId("Excel.Application")>
     Public Class Application
         Public Property Visible As Boolean
