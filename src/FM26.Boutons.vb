@@ -2,7 +2,6 @@ Imports System.IO
 Imports Microsoft.Office.Interop
 
 Partial Public Class FM26
-    Inherits System.Windows.Forms.Form
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         ' End stops the program at once without running form closing events, so the data store

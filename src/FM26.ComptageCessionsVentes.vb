@@ -5,7 +5,6 @@ Imports Microsoft.Office.Interop
 Imports System.Runtime.InteropServices
 
 Partial Public Class FM26
-    Inherits System.Windows.Forms.Form
 
     Private nbV As Integer
     Private nbC As Integer

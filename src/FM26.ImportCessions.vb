@@ -1,6 +1,5 @@
 Imports System.Data.OleDb
 Partial Public Class FM26
-    Inherits System.Windows.Forms.Form
 
     Public Sub colonC()
         Dim dtx As New DataTable

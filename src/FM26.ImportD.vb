@@ -1,5 +1,4 @@
 Partial Public Class FM26
-    Inherits System.Windows.Forms.Form
 
     Public Sub importD()
         Dim monAPPLI_EXCEL As New Microsoft.Office.Interop.Excel.Application

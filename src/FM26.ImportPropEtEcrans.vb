@@ -2,7 +2,6 @@ Imports System.Data.OleDb
 Imports Microsoft.Office.Interop
 
 Partial Public Class FM26
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents DateTimePicker2 As System.Windows.Forms.DateTimePicker
     Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker

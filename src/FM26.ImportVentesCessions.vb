@@ -1,7 +1,6 @@
 Imports Microsoft.Office.Interop
 Imports System.Data.OleDb
 Partial Public Class FM26
-    Inherits System.Windows.Forms.Form
 
     Public fich1 As Object
 

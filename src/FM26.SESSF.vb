@@ -1,5 +1,4 @@
 Partial Public Class FM26
-    Inherits System.Windows.Forms.Form
 
     Public Sub SESSF()
 

@@ -1,7 +1,6 @@
 Imports Microsoft.Office.Interop
 Imports System.IO
 Partial Public Class FM26
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Button3 As System.Windows.Forms.Button
