@@ -7,7 +7,7 @@ Public Class FDJ
         connect26()
         Etab()
 
-        Dim tot As Double
+        Dim coursA As Double
 
         Dim cumAc As Long = 0
         Dim cumV As Long = 0
@@ -15,7 +15,7 @@ Public Class FDJ
         Dim cumCA As Long = 0
 
 
-        tot = 0
+        coursA = 0
 
         Dim cherOrdre As Integer = 0
 
@@ -24,7 +24,7 @@ Public Class FDJ
             cumV = 0
             cumC = 0
             cumCA = 0
-            tot = 0
+            coursA = 0
 
             dts1.Clear()
             sql = "select * from Achat WHERE CDate(DateO)>=? AND CDate(DateO)<=? AND ordre=?"
@@ -45,7 +45,7 @@ Public Class FDJ
 
                 ' The rate kept is the one on the last purchase row in the order the query returns
                 ' them, since the SQL has no ORDER BY.
-                tot = dtt1.Rows(i).Item("cours")
+                coursA = dtt1.Rows(i).Item("cours")
             Next i
 
             dts1.Clear()
@@ -101,7 +101,7 @@ Public Class FDJ
             ' returned is written, and an empty result throws here.
             dtt.Rows(0).Item("Dat1") = xdat2
             dtt.Rows(0).Item("Achat") = cumCA
-            dtt.Rows(0).Item("CoursA") = tot
+            dtt.Rows(0).Item("CoursA") = coursA
 
             ' The command builder derives the UPDATE from the select, which needs tmpD to have a
             ' primary key.

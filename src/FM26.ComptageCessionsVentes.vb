@@ -14,15 +14,15 @@ Partial Public Class FM26
     ''' </summary>
     Sub tmp()
         Dim xLapp As Excel.Application
-        Dim xLwrite As Excel.Worksheet
+        Dim xLsheet As Excel.Worksheet
         Dim srow1 As Integer
         xLapp = New Excel.Application
         xLapp.Visible = False
         fich1 = Application.StartupPath & "\vente.xlsx"
         xLapp.Workbooks.Open(fich1)
-        xLwrite = xLapp.ActiveWorkbook.Worksheets("operation_vente_view")
-        nbV = xLwrite.UsedRange.Rows.Count
-        srow1 = xLwrite.Cells(xLwrite.Rows.Count, 1).End(Excel.XlDirection.xlUp).Row
+        xLsheet = xLapp.ActiveWorkbook.Worksheets("operation_vente_view")
+        nbV = xLsheet.UsedRange.Rows.Count
+        srow1 = xLsheet.Cells(xLsheet.Rows.Count, 1).End(Excel.XlDirection.xlUp).Row
         ' Turning alerts off lets the workbook close without Excel asking whether to save.
         xLapp.DisplayAlerts = False
         xLapp.Workbooks.Close()
@@ -33,10 +33,10 @@ Partial Public Class FM26
         xLapp.Visible = False
         fich1 = Application.StartupPath & "\cession.xlsx"
         xLapp.Workbooks.Open(fich1)
-        xLwrite = xLapp.ActiveWorkbook.Worksheets("operation_cession_view")
+        xLsheet = xLapp.ActiveWorkbook.Worksheets("operation_cession_view")
         nbC = 0
-        nbC = xLwrite.UsedRange.Rows.Count
-        srow1 = xLwrite.Cells(xLwrite.Rows.Count, 1).End(Excel.XlDirection.xlUp).Row
+        nbC = xLsheet.UsedRange.Rows.Count
+        srow1 = xLsheet.Cells(xLsheet.Rows.Count, 1).End(Excel.XlDirection.xlUp).Row
         xLapp.DisplayAlerts = False
         xLapp.Workbooks.Close()
         xLapp.Application.Quit()
@@ -59,13 +59,13 @@ Partial Public Class FM26
         Dim ix As Integer
         Dim jx As Integer
         Dim kx As Integer
-        Dim gtc As Double
+        Dim cours As Double
         Dim drt As DataRow
-        Dim sens As String
-        Dim ddo As String
-        Dim mtd As Double
-        Dim mttd As Double
-        Dim df As String
+        Dim statut As String
+        Dim devise As String
+        Dim montantMAD As Double
+        Dim montant As Double
+        Dim heure As String
 
         app = New Excel.Application
         app.Visible = False
@@ -125,16 +125,16 @@ Partial Public Class FM26
             ' From here on a failing statement is skipped, and Err is cleared at each row; a row
             ' with a value that cannot be read is not stored. An empty cell reads as 0.
             On Error Resume Next
-            sens = drt("Statut").ToString
-            df = drt("Date de la cession").ToString
-            ddo = drt("Devise").ToString
+            statut = drt("Statut").ToString
+            heure = drt("Date de la cession").ToString
+            devise = drt("Devise").ToString
             ' The rate is read by position: index 24 is the 25th column of the sheet.
-            gtc = Nombre(drt(24))
-            mttd = Nombre(drt("Montant devises à céder"))
-            mtd = Nombre(drt("Contrevaleur en MAD"))
+            cours = Nombre(drt(24))
+            montant = Nombre(drt("Montant devises à céder"))
+            montantMAD = Nombre(drt("Contrevaleur en MAD"))
             ' Each currency gets a fixed sort code from 0 to 15; a code not listed leaves xordre
             ' as the previous row set it.
-            Select Case ddo
+            Select Case devise
                 Case "EUR"
                     xordre = 0
                 Case "USD"
@@ -169,16 +169,16 @@ Partial Public Class FM26
                     xordre = 15
             End Select
             ' Only this exact status text is stored, so accents and case must match the export.
-            If sens = "Finalisée" And Err.Number = 0 Then
+            If statut = "Finalisée" And Err.Number = 0 Then
                 dtr = dts1.Tables("cession").NewRow
                 ' DateValue keeps only the date, while Heure gets the full date and time text.
-                dtr.Item("DateO") = DateValue(df)
-                dtr.Item("Heure") = df
+                dtr.Item("DateO") = DateValue(heure)
+                dtr.Item("Heure") = heure
                 dtr.Item("Ordre") = xordre
-                dtr.Item("Devise") = ddo
-                dtr.Item("Cours") = gtc
-                dtr.Item("MAD") = mtd
-                dtr.Item("Montant") = mttd
+                dtr.Item("Devise") = devise
+                dtr.Item("Cours") = cours
+                dtr.Item("MAD") = montantMAD
+                dtr.Item("Montant") = montant
                 dts1.Tables("cession").Rows.Add(dtr)
                 ' The builder supplies the insert command, and each row is written as soon as it
                 ' is added.
@@ -206,14 +206,14 @@ Partial Public Class FM26
         Dim row As DataRow
         Dim ix As Integer
         Dim jx As Integer
-        Dim gtc As Double
+        Dim cours As Double
         Dim dt As New DataTable
         Dim drt As DataRow
-        Dim sens As String
-        Dim ddo As String
-        Dim mtd As Double
-        Dim mttd As Double
-        Dim df As String
+        Dim statut As String
+        Dim devise As String
+        Dim montantMAD As Double
+        Dim montant As Double
+        Dim heure As String
 
         app = New Excel.Application
         app.Visible = False
@@ -259,15 +259,15 @@ Partial Public Class FM26
                 dt.Rows.Add(row)
             Next
             For Each drt In dt.Rows
-                sens = drt("Statut").ToString
+                statut = drt("Statut").ToString
                 ' Only registered sales are stored, and the status text must match exactly.
-                If sens = "Enregistrée" Then
-                    df = drt("Date de création").ToString
-                    ddo = drt("Devise").ToString
-                    gtc = Nombre(drt("Cours de change accordé"))
-                    mttd = Nombre(drt("Montant en devises"))
-                    mtd = Nombre(drt("Contrevaleur en MAD"))
-                    Select Case ddo
+                If statut = "Enregistrée" Then
+                    heure = drt("Date de création").ToString
+                    devise = drt("Devise").ToString
+                    cours = Nombre(drt("Cours de change accordé"))
+                    montant = Nombre(drt("Montant en devises"))
+                    montantMAD = Nombre(drt("Contrevaleur en MAD"))
+                    Select Case devise
                         Case "EUR"
                             xordre = 0
                         Case "USD"
@@ -301,15 +301,15 @@ Partial Public Class FM26
                         Case "OMR"
                             xordre = 15
                     End Select
-                    If sens = "Enregistrée" And Not Stocke("vente", df, ddo, mttd) Then
+                    If statut = "Enregistrée" And Not Stocke("vente", heure, devise, montant) Then
                         dtr = dts1.Tables("vente").NewRow
-                        dtr.Item("DateO") = DateValue(df)
-                        dtr.Item("Heure") = df
+                        dtr.Item("DateO") = DateValue(heure)
+                        dtr.Item("Heure") = heure
                         dtr.Item("Ordre") = xordre
-                        dtr.Item("Devise") = ddo
-                        dtr.Item("Montant") = mttd
-                        dtr.Item("Cours") = gtc
-                        dtr.Item("MAD") = mtd
+                        dtr.Item("Devise") = devise
+                        dtr.Item("Montant") = montant
+                        dtr.Item("Cours") = cours
+                        dtr.Item("MAD") = montantMAD
                         dts1.Tables("vente").Rows.Add(dtr)
                         cmdb = New OleDb.OleDbCommandBuilder(dta1)
                         dta1.Update(dts1, "vente")

@@ -51,12 +51,12 @@ Partial Public Class FM26
             Dim dr As DataRow
             ' Rows are matched by position: the first nb sheet rows are taken as already stored,
             ' so reading resumes at sheet row 2 + nb.
-            For ex As Integer = 2 + nb To maxR
+            For ligne As Integer = 2 + nb To maxR
                 dr = dtx.NewRow
                 For col = 1 To maxC
                     ' Empty cells stay DBNull.
-                    If rn.Cells(ex, col).Value Is Nothing = False Then
-                        dr(col - 1) = rn.Cells(ex, col).Value
+                    If rn.Cells(ligne, col).Value Is Nothing = False Then
+                        dr(col - 1) = rn.Cells(ligne, col).Value
                     End If
                 Next
                 dtx.Rows.Add(dr)

@@ -40,8 +40,8 @@ Partial Public Class FM26
             nbre = (derlig - 1) - nb
             For i = 2 + nb To derlig
                 Dim statut As String = wsl.Range("AG" & i).Value
-                Dim etat As String = wsl.Range("AO" & i).Value
-                If statut = "Enregistrée" And etat = "Billet de banque" Then
+                Dim support As String = wsl.Range("AO" & i).Value
+                If statut = "Enregistrée" And support = "Billet de banque" Then
                     Dim d1 As String = wsl.Range("D" & i).Value
                     Dim dev As String = wsl.Range("AQ" & i).Value
                     Dim cour As Double = wsl.Range("AS" & i).Value
@@ -86,7 +86,7 @@ Partial Public Class FM26
 
                     End Select
 
-                    If statut = "Enregistrée" And etat = "Billet de banque" And Not Stocke("vente", d1, dev, mont) Then
+                    If statut = "Enregistrée" And support = "Billet de banque" And Not Stocke("vente", d1, dev, mont) Then
                         dtr = dts1.Tables("vente").NewRow
                         ' DateO keeps only the date part, while Heure receives the whole cell
                         ' text.
@@ -255,7 +255,7 @@ Partial Public Class FM26
             Tapp.Rows.Add(dtr)
         Next
 
-        Dim vfn As Integer
+        Dim n As Integer
         connect26()
 
         sql = "select * from vente"
@@ -268,8 +268,8 @@ Partial Public Class FM26
         If dtt1.Rows.Count > 0 Then
             ' Delete only marks rows, so the indexes stay valid while looping forward. The
             ' deletions reach the database at the following Update.
-            For vfn = 0 To dtt1.Rows.Count - 1
-                dtt1.Rows(vfn).Delete()
+            For n = 0 To dtt1.Rows.Count - 1
+                dtt1.Rows(n).Delete()
             Next
             ' The command builder writes the DELETE and INSERT statements from the select, and it
             ' needs a primary key on vente to build DELETE.

@@ -50,7 +50,7 @@ Partial Public Class FM26
         ' 11 are read. Nothing is read once the table holds as many rows as the sheet has data
         ' rows.
         If nb < (nrow - 1) Then
-            Dim ncs, vdevise As String
+            Dim statut, support As String
             nbre = nrow - 1 - nb
             ''''Chargement des enregistrements du fichier valider
             connect26()
@@ -65,10 +65,10 @@ Partial Public Class FM26
                 ' Fields are read by fixed column letters: AA status, AJ support, D creation date,
                 ' AL currency, AN rate, AO foreign amount, AK MAD value. Moving a column in the
                 ' export changes what is read here.
-                ncs = WorksheetTemp.Range("AA" & ni).Value
-                vdevise = WorksheetTemp.Range("AJ" & ni).Value
+                statut = WorksheetTemp.Range("AA" & ni).Value
+                support = WorksheetTemp.Range("AJ" & ni).Value
 
-                If ncs = "Enregistrée" And vdevise = "Billet de banque" Then
+                If statut = "Enregistrée" And support = "Billet de banque" Then
                     Dim xdate, xdevise As String
                     Dim xCours, xMTD, xMnt As Double
                     xdate = WorksheetTemp.Range("D" & ni).Value
@@ -112,7 +112,7 @@ Partial Public Class FM26
                         Case "OMR"
                             xordre = 15
                     End Select
-                    If ncs = "Enregistrée" And vdevise = "Billet de banque" And Not Stocke("achat", xdate, xdevise, xMnt) Then
+                    If statut = "Enregistrée" And support = "Billet de banque" And Not Stocke("achat", xdate, xdevise, xMnt) Then
                         dtr = dts1.Tables("achat").NewRow
                         ' DateO keeps only the date part, while Heure keeps the full text of the
                         ' creation date.
@@ -167,9 +167,9 @@ Partial Public Class FM26
         dtt1 = dts1.Tables("achat")
         nb = dtt1.Rows.Count
         If nb < (nrow - 1) Then
-            Dim max As Integer
+            Dim col As Integer
             Dim nol As Integer
-            Dim ncs, vdevise As String
+            Dim statut, support As String
             Dim xcolumn As String
             Dim xdataRow As System.Data.DataRow
             Dim achatrng As Microsoft.Office.Interop.Excel.Range
@@ -181,10 +181,10 @@ Partial Public Class FM26
             xcolumncount = achatrng.Columns.Count
             ' Header cells become DataTable column names, and blank ones are named "Colonne" plus
             ' the column number. Two identical headers make Columns.Add throw.
-            For max = 1 To xcolumncount
-                xcolumn = achatrng.Cells(1, max).Value
+            For col = 1 To xcolumncount
+                xcolumn = achatrng.Cells(1, col).Value
                 If String.IsNullOrWhiteSpace(xcolumn) Then
-                    xcolumn = "Colonne" & max
+                    xcolumn = "Colonne" & col
                 End If
                 dtt.Columns.Add(xcolumn)
             Next
@@ -203,10 +203,10 @@ Partial Public Class FM26
             ' Fields are read here by header text, so the column order of the export does not
             ' matter, but a renamed header does. An empty rate, amount or MAD cell reads as 0.
             For Each drp As Data.DataRow In dtt.Rows()
-                ncs = drp("Statut").ToString()
-                vdevise = drp("Support Devises").ToString()
+                statut = drp("Statut").ToString()
+                support = drp("Support Devises").ToString()
 
-                If ncs = "Enregistrée" And vdevise = "Billet de banque" Then
+                If statut = "Enregistrée" And support = "Billet de banque" Then
                     Dim xdate, xdevise As String
                     Dim xCours, xMTD, xMnt As Double
                     xdate = drp("Date de création").ToString()
@@ -248,7 +248,7 @@ Partial Public Class FM26
                         Case "OMR"
                             xordre = 15
                     End Select
-                    If ncs = "Enregistrée" And vdevise = "Billet de banque" And Not Stocke("achat", xdate, xdevise, xMnt) Then
+                    If statut = "Enregistrée" And support = "Billet de banque" And Not Stocke("achat", xdate, xdevise, xMnt) Then
                         dtr = dts1.Tables("achat").NewRow
                         dtr.Item("DateO") = DateValue(xdate)
                         dtr.Item("Heure") = xdate
