@@ -11,7 +11,7 @@ Partial Public Class FM26
 
     End Sub
     ''' <summary>
-    ''' FAtt stays visible while the steps below run one after another on the UI thread.
+    ''' Form1 stays visible while the steps below run one after another on the UI thread.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Form1.Show()

@@ -46,7 +46,6 @@ Partial Public Class FM26
     ''' Replaces the whole cession table with the finalised operations from cession.xlsx.
     ''' </summary>
     Sub cess()
-        'Sub 2
         Dim app As Excel.Application
         Dim dtable As New DataTable
         Dim iColCount As Integer
@@ -195,7 +194,6 @@ Partial Public Class FM26
     ''' Appends to the vente table only the rows of vente.xlsx beyond those already stored.
     ''' </summary>
     Sub colonV()
-        'Sub 2
         Dim app As Excel.Application
         Dim iColCount As Integer
         Dim rCount As Integer

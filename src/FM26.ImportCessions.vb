@@ -34,7 +34,7 @@ Partial Public Class FM26
         dta1.Fill(dts1, "cession")
         dtt1 = dts1.Tables("cession")
         nb = dtt1.Rows.Count
-        ' Row 1 of the sheet is the header, so it holds maxR - 1 sales. New rows are read only
+        ' Row 1 of the sheet is the header, so it holds maxR - 1 cessions. New rows are read only
         ' when that exceeds the stored count. For example, maxR = 51 and nb = 40 gives 10 rows to
         ' read.
         If nb < maxR - 1 Then

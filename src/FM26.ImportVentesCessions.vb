@@ -115,7 +115,7 @@ Partial Public Class FM26
     End Sub
 
     ''' <summary>
-    ''' Appends completed purchases from cession.xlsx to the cession table. It uses the same resume
+    ''' Appends finalised cessions from cession.xlsx to the cession table. It uses the same resume
     ''' rule as ventR: row 1 holds headers and reading starts at 2 + nb.
     ''' </summary>
     Sub cesR()
